@@ -21,7 +21,7 @@ Public Class Form1
         ' The 9 is the last index of the ten-character phrase, so ctr stays within 0 to 9;
         ' changing s requires changing this bound.
         If ctr >= 0 And ctr < 9 Then
-            ctr = Val(ctr) + Val(1)
+            ctr = ctr + 1
             txt_cadena.Text = chars(ctr)
             Label1.Text = ctr
         Else
@@ -36,7 +36,7 @@ Public Class Form1
 
         ' Steps back only while ctr is above 0, so chars(ctr) never reads below index 0.
         If ctr <= 9 And ctr > 0 Then
-            ctr = Val(ctr) - Val(1)
+            ctr = ctr - 1
             txt_cadena.Text = chars(ctr)
             Label1.Text = ctr
         Else
